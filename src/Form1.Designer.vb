@@ -72,7 +72,7 @@ Partial Class Form1
         '
         'ItmList
         '
-        Me.ItmList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.Item_ID, Me.Quantity, Me.ItemPrice})
+        Me.ItmList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.Item_ID, Me.ItemPrice, Me.Quantity})
         Me.ItmList.FullRowSelect = True
         Me.ItmList.GridLines = True
         Me.ItmList.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable

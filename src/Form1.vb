@@ -146,11 +146,11 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         makeReportAndOutputFile()
     End Sub
 
-    Private Sub checkShopId(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub checkShopId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShopID.TextChanged
         If IsNumeric(ShopID.Text) = False And ShopID.Text.Length >= 1 Then
             MsgBox("Please use a number for the shop id", , ">_>")
             ' Drops the last character and assumes it was the one that made the text non-numeric.
@@ -159,11 +159,11 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         makeSQLCode()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NPCId.TextChanged
         If IsNumeric(NPCId.Text) = False And NPCId.Text.Length >= 1 Then
             MsgBox("Please use a number for the NPC id", , ">_>")
             NPCId.Text = NPCId.Text.Remove(NPCId.Text.Length - 1, 1).ToString
@@ -185,6 +185,12 @@ Public Class Form1
         a.SubItems.Add(price.ToString)
         calcAmountOfItems()
     End Sub
+
+    Sub getNPCName(ByVal npcid As String)
+        Dim table As DataTable = MySQLConnectionDialog.ReadTable("SELECT name FROM npcdata WHERE npcid = @id", npcid)
+        NPCName.Text = If(table.Rows.Count > 0, table.Rows(0)("name").ToString, "")
+    End Sub
+
     Private Sub LoadShop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim shopIdInput As String = InputBox("Shopid:", "Load Shop")
         Dim choosen As MsgBoxResult = MsgBoxResult.Ok
@@ -258,7 +264,7 @@ Public Class Form1
         MySQLConnectionDialog.ShowDialog()
     End Sub
 
-    Private Sub SelectNPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectNPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectNPC.Click
         NPC_Chooser.ShowDialog()
         If NPC_Chooser.NPC.SelectedItems.Count = 0 Then
             Exit Sub
@@ -267,12 +273,13 @@ Public Class Form1
         getNPCName(NPC_Chooser.npcs(NPC_Chooser.NPC.SelectedIndex).ToString)
     End Sub
 
-    Private Sub ReCalcAmountItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReCalcAmountItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReCalcAmountItems.Click
         calcAmountOfItems()
     End Sub
 
 
-    Private Sub SelectShop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectShop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectShop.Click
+        LoadShop_Click(sender, e)
     End Sub
 
     Private Sub LoadShopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadShopToolStripMenuItem.Click

@@ -1,0 +1,3 @@
+Public Class Report
+
+End Class

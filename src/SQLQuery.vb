@@ -1,0 +1,3 @@
+Public Class SQLQuery
+
+End Class
