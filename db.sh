@@ -8,7 +8,7 @@ if ! mariadb-admin --socket=$dir/sock ping >/dev/null 2>&1; then
   rm -rf $dir && mkdir -p $dir
   mariadb-install-db --datadir=$dir/data --auth-root-authentication-method=normal >/dev/null 2>&1
   mariadbd --datadir=$dir/data --user=root --bind-address=127.0.0.1 --port=3306 --socket=$dir/sock >$dir/log 2>&1 &
-  until mariadb-admin --socket=$dir/sock ping >/dev/null 2>&1; do sleep 1; done
+  for i in $(seq 30); do mariadb-admin --socket=$dir/sock ping >/dev/null 2>&1 && break; sleep 1; done
 fi
 mariadb --socket=$dir/sock -uroot <<'SQL'
 CREATE DATABASE IF NOT EXISTS mcdb;
