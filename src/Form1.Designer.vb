@@ -45,7 +45,7 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoadShopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DAtabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MakeSQLQueryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MakeReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -251,7 +251,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadShopToolStripMenuItem, Me.DAtabaseToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadShopToolStripMenuItem, Me.DatabaseToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -262,11 +262,11 @@ Partial Class Form1
         Me.LoadShopToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
         Me.LoadShopToolStripMenuItem.Text = "Load Shop"
         '
-        'DAtabaseToolStripMenuItem
+        'DatabaseToolStripMenuItem
         '
-        Me.DAtabaseToolStripMenuItem.Name = "DAtabaseToolStripMenuItem"
-        Me.DAtabaseToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
-        Me.DAtabaseToolStripMenuItem.Text = "Database settings"
+        Me.DatabaseToolStripMenuItem.Name = "DatabaseToolStripMenuItem"
+        Me.DatabaseToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.DatabaseToolStripMenuItem.Text = "Database settings"
         '
         'OptionsToolStripMenuItem
         '
@@ -456,7 +456,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoadShopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DAtabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MakeSQLQueryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MakeReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

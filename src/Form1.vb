@@ -163,7 +163,7 @@ Public Class Form1
         makeSQLCode()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NPCId.TextChanged
+    Private Sub checkNPCId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NPCId.TextChanged
         If IsNumeric(NPCId.Text) = False And NPCId.Text.Length >= 1 Then
             MsgBox("Please use a number for the NPC id", , ">_>")
             NPCId.Text = NPCId.Text.Remove(NPCId.Text.Length - 1, 1).ToString
@@ -175,7 +175,7 @@ Public Class Form1
         MySQLConnectionDialog.ShowDialog()
     End Sub
 
-    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBStatus.Click
+    Private Sub DBStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBStatus.Click
         MySQLConnectionDialog.ShowDialog()
     End Sub
 
@@ -294,7 +294,7 @@ Public Class Form1
         makeReportAndOutputFile()
     End Sub
 
-    Private Sub DAtabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DAtabaseToolStripMenuItem.Click
+    Private Sub DatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatabaseToolStripMenuItem.Click
         MySQLConnectionDialog.ShowDialog()
     End Sub
 

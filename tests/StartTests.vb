@@ -29,7 +29,7 @@ Public Class StartTests
         Assert.Equal("Not Connected", Forms.Form1.DBStatus.Text)
 
         ' The dialog opens again from File > Database settings and from the status label.
-        Forms.Form1.DAtabaseToolStripMenuItem.PerformClick()
+        Forms.Form1.DatabaseToolStripMenuItem.PerformClick()
         Connect(Login)
         Forms.Form1.DBStatus.PerformClick()
         Assert.Equal(5, Shown.Count)
