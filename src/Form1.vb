@@ -7,11 +7,10 @@ Public Class Form1
 
     Sub makeReportAndOutputFile()
         Report.TextBox1.Text = "Begin report:" & vbNewLine & vbNewLine
-        Dim i As Integer = 0
         ' The report numbers count down the same way as the sort values written by makeSQLCode.
-        i = ItmList.Items.Count
+        Dim i As Integer = ItmList.Items.Count
         For Each item As ListViewItem In ItmList.Items
-            Report.TextBox1.Text = (Report.TextBox1.Text + item.Text + " : " + i.ToString + vbNewLine)
+            Report.TextBox1.Text = Report.TextBox1.Text + item.Text + " : " + i.ToString + vbNewLine
             i = i - 1
         Next item
         Report.TextBox1.Text = Report.TextBox1.Text + "End report"
@@ -43,8 +42,7 @@ Public Class Form1
             SQLQuery.Query.Text = SQLQuery.Query.Text + "INSERT INTO shopdata (shopid, npcid) VALUES (" & ShopID.Text & ", " & NPCId.Text & ");" & vbNewLine & vbNewLine
         End If
         SQLQuery.Query.Text = SQLQuery.Query.Text + "INSERT INTO shopitemdata (shopid, itemid, price, sort) VALUES "
-        Dim i As Integer = 0
-        i = ItmList.Items.Count
+        Dim i As Integer = ItmList.Items.Count
         ' Each row's sort value counts down from the item count, so the top row gets the highest
         ' value. For example, with items A, B and C the rows get sort 3, 2 and 1. Loading orders
         ' by sort DESC, so a saved shop comes back in the same list order.
@@ -154,7 +152,7 @@ Public Class Form1
         If IsNumeric(ShopID.Text) = False And ShopID.Text.Length >= 1 Then
             MsgBox("Please use a number for the shop id", , ">_>")
             ' Drops the last character and assumes it was the one that made the text non-numeric.
-            ShopID.Text = ShopID.Text.Remove(ShopID.Text.Length - 1, 1).ToString
+            ShopID.Text = ShopID.Text.Remove(ShopID.Text.Length - 1, 1)
             ShopID.Focus()
         End If
     End Sub
@@ -166,7 +164,7 @@ Public Class Form1
     Private Sub checkNPCId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NPCId.TextChanged
         If IsNumeric(NPCId.Text) = False And NPCId.Text.Length >= 1 Then
             MsgBox("Please use a number for the NPC id", , ">_>")
-            NPCId.Text = NPCId.Text.Remove(NPCId.Text.Length - 1, 1).ToString
+            NPCId.Text = NPCId.Text.Remove(NPCId.Text.Length - 1, 1)
             NPCId.Focus()
         End If
     End Sub
@@ -197,12 +195,12 @@ Public Class Form1
         ' The prompt repeats while the input is non-empty and not numeric. Empty input, which is
         ' also what Cancel returns, ends the load.
         While choosen = MsgBoxResult.Ok And shopIdInput <> "" And IsNumeric(shopIdInput) = False
-            choosen = MsgBox("Only numbers are allowed!", , )
+            choosen = MsgBox("Only numbers are allowed!")
             shopIdInput = InputBox("Shopid:", "Load shop")
         End While
         If choosen = MsgBoxResult.Cancel Or shopIdInput = "" Then Exit Sub
         ' The shop id is set before connecting, so it stays in the field even when loading fails.
-        ShopID.Text = shopIdInput.ToString
+        ShopID.Text = shopIdInput
 
         'Set Database fields
         Dim mycn As New MySqlConnection
